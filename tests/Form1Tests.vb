@@ -15,8 +15,8 @@ Public Class Form1Tests
         form.Dispose()
     End Sub
 
-    Private Function Find(name As String) As Control
-        Return form.Controls.Find(name, True).Single()
+    Private Function Find(name As String, Optional owner As Form = Nothing) As Control
+        Return If(owner, form).Controls.Find(name, True).Single()
     End Function
 
     ''' <summary>Fills the boxes given as name, text pairs, clicks the button and returns the label.</summary>
@@ -44,9 +44,8 @@ Public Class Form1Tests
         Assert.NotNull(main)
         Dim seen As String = Nothing
         main.Invoke(Sub()
-                        Dim mainFind = Function(name As String) main.Controls.Find(name, True).Single()
-                        seen = String.Join("|", main.Visible, CType(mainFind("RadioButton2_uH"), RadioButton).Checked,
-                                           mainFind("lblTurnsA").Text, mainFind("lblAL_B").Text, mainFind("lbl_Ind_C").Text)
+                        seen = String.Join("|", main.Visible, CType(Find("RadioButton2_uH", main), RadioButton).Checked,
+                                           Find("lblTurnsA", main).Text, Find("lblAL_B", main).Text, Find("lbl_Ind_C", main).Text)
                         main.Close()
                     End Sub)
         Assert.Equal("True|True|||", seen)
