@@ -19,12 +19,11 @@ Public Class Form1
                 Factor = 1000.0
             End If
 
-            ' A failed parse leaves the value at 0 and focuses the box, but the calculation still
-            ' runs. With AL 0, Double division gives Infinity or NaN rather than an exception.
+            ' A failed parse focuses the box and stops, leaving the result empty.
             Try : Ind = Double.Parse(tbIndA.Text, us)
-            Catch ex As Exception : tbIndA.Focus() : End Try
+            Catch ex As Exception : tbIndA.Focus() : Exit Sub : End Try
             Try : AL = Double.Parse(tbALa.Text, us)
-            Catch ex As Exception : tbALa.Focus() : End Try
+            Catch ex As Exception : tbALa.Focus() : Exit Sub : End Try
 
             ' Factor puts L in uH to match AL in uH per 100 turns. Example: 100 uH with AL 25
             ' gives 100*sqrt(4) = 200 turns.
@@ -44,9 +43,8 @@ Public Class Form1
         lblTurnsA.Text = ""
         lblAL_B.Text = ""
         lbl_Ind_C.Text = ""
-        ' The page is resolved against the working directory, which may differ from the
-        ' executable's folder.
-        WebBrowser1.Navigate(System.IO.Directory.GetCurrentDirectory + "\ALvalues.htm")
+        ' The page is resolved against the executable's folder, where the build puts it.
+        WebBrowser1.Navigate(System.IO.Path.Combine(Application.StartupPath, "ALvalues.htm"))
 
     End Sub
 
@@ -65,9 +63,9 @@ Public Class Form1
             End If
 
             Try : Ind = Double.Parse(tbInductanceB.Text, us)
-            Catch ex As Exception : tbInductanceB.Focus() : End Try
+            Catch ex As Exception : tbInductanceB.Focus() : Exit Sub : End Try
             Try : Turns = Double.Parse(tbTurnsB.Text, us)
-            Catch ex As Exception : tbTurnsB.Focus() : End Try
+            Catch ex As Exception : tbTurnsB.Focus() : Exit Sub : End Try
 
             ' Example: 100 uH on 200 turns gives 100 / 4 = 25.
             result = Ind * Factor / ((Turns * Turns) / 10000.0)
@@ -84,9 +82,9 @@ Public Class Form1
             lbl_Ind_C.Text = ""
 
             Try : Turns = Double.Parse(tbTurns_C.Text, us)
-            Catch ex As Exception : tbTurns_C.Focus() : End Try
+            Catch ex As Exception : tbTurns_C.Focus() : Exit Sub : End Try
             Try : AL = Double.Parse(tbAL_C.Text, us)
-            Catch ex As Exception : tbAL_C.Focus() : End Try
+            Catch ex As Exception : tbAL_C.Focus() : Exit Sub : End Try
 
             ' Ind is in uH. Example: 50 turns with AL 40 gives 0.25*40 = 10 uH.
             Ind = (Turns * Turns) / 10000.0 * AL

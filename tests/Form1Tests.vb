@@ -86,12 +86,12 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData("CalculateA", "lblTurnsA", "tbIndA", "tbALa", "25", "0")>
-    <InlineData("CalculateB", "lblAL_B", "tbInductanceB", "tbTurnsB", "200", "0")>
-    <InlineData("CalculateC", "lbl_Ind_C", "tbAL_C", "tbTurns_C", "50", "0 nH")>
-    Public Sub EmptyBoxTakesFocusAndCountsAsZero(button As String, label As String, empty As String, other As String, value As String, shown As String)
-        Assert.Equal(shown, Calculate(button, label, empty, "", other, value))
-        Assert.True(Find(empty).Focused)
+    <InlineData("CalculateA", "lblTurnsA", "tbIndA", "", "tbALa", "25")>
+    <InlineData("CalculateB", "lblAL_B", "tbInductanceB", "abc", "tbTurnsB", "200")>
+    <InlineData("CalculateC", "lbl_Ind_C", "tbAL_C", "", "tbTurns_C", "50")>
+    Public Sub EmptyOrBadBoxTakesFocusAndShowsNoResult(button As String, label As String, box As String, bad As String, other As String, value As String)
+        Assert.Equal("", Calculate(button, label, box, bad, other, value))
+        Assert.True(Find(box).Focused)
     End Sub
 
     <Fact>
