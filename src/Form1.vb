@@ -31,7 +31,6 @@ Public Class Form1
             lblTurnsA.Text = Math.Round(result, 1).ToString(us)
 
         Catch ex As Exception
-            Dim report As String = ex.ToString
         End Try
     End Sub
 
@@ -72,7 +71,6 @@ Public Class Form1
             lblAL_B.Text = Math.Round(result, 0).ToString(us)
 
         Catch ex As Exception
-            Dim report As String = ex.ToString
         End Try
     End Sub
 
@@ -99,7 +97,6 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-            Dim report As String = ex.ToString
         End Try
     End Sub
 
